@@ -52,10 +52,10 @@ static unsigned int output_at(struct card *c, double step)
     return c->pattern[(unsigned long long)step % c->pattern_count];
 }
 
-static unsigned int do_moved(struct card *c)
+/* Pattern steps since the continuous output started. */
+static double do_step(struct card *c)
 {
-    double moved = (now() - c->do_start) * c->do_rate, total = (double)c->pattern_count * c->iterations;
-    return c->pattern ? (unsigned int)(moved < total ? moved : total) : 0;
+    return (now() - c->do_start) * c->do_rate;
 }
 
 short d64h_scan(short *pCardNum, byte *pAvailCards)
@@ -83,9 +83,12 @@ short d64h_open(byte bCardID)
 
 short d64h_do_async_clear(byte bCardID, unsigned int *pAccessCount)
 {
+    double step, total;
     CARD(bCardID);
-    *pAccessCount = do_moved(c);
-    c->port = output_at(c, (now() - c->do_start) * c->do_rate);
+    step = do_step(c);
+    total = (double)c->pattern_count * c->iterations;
+    *pAccessCount = c->pattern ? (unsigned int)(step < total ? step : total) : 0;
+    c->port = output_at(c, step);
     free(c->pattern);
     c->pattern = NULL;
     return SUCCESS_NO_ERROR;
@@ -121,7 +124,7 @@ short d64h_do_writeport(byte bCardID, unsigned int dwValue)
 short d64h_di_readport(byte bCardID, unsigned int *pValue)
 {
     CARD(bCardID);
-    *pValue = output_at(c, (now() - c->do_start) * c->do_rate);
+    *pValue = output_at(c, do_step(c));
     return SUCCESS_NO_ERROR;
 }
 
