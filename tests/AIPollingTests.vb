@@ -29,6 +29,7 @@ Public Class AIPollingTests
             Activate(form)
             Assert.Equal("&STOP", active.Text)
             Assert.False(Find(Of Button)(form, "btnExit").Enabled)
+            Assert.False(CardIsClosed(1), "ACTIVE did not open the selected card 1")
 
             Assert.True(PumpUntil(Function() DiBuf(form)(256) <> 0), "no half was plotted")
             Assert.Equal(&HFFFFFFFFUI, DiBuf(form)(256))
@@ -39,6 +40,14 @@ Public Class AIPollingTests
             Assert.Equal("&ACTIVE", active.Text)
             Assert.True(Find(Of Button)(form, "btnExit").Enabled)
             Assert.True(CardIsClosed(1))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExitClosesTheForm()
+        Using form As Form1 = Start(Of Form1)()
+            Find(Of Button)(form, "btnExit").PerformClick()
+            Assert.True(form.IsDisposed)
         End Using
     End Sub
 

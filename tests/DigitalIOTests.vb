@@ -20,6 +20,14 @@ Public Class DigitalIOTests
     End Sub
 
     <Fact>
+    Public Sub ExitClosesTheForm()
+        Using form As Form1 = Start(Of Form1)()
+            Find(Of Button)(form, "btnExit").PerformClick()
+            Assert.True(form.IsDisposed)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ActiveWithoutABoardAsksForOne()
         Using form As Form1 = Start(Of Form1)()
             Dim active As Button = Find(Of Button)(form, "btnActive")
@@ -33,7 +41,7 @@ Public Class DigitalIOTests
     Public Sub ClickedOutputLampsLightTheMatchingInputLamps()
         Using form As Form1 = Start(Of Form1)()
             Dim active As Button = Find(Of Button)(form, "btnActive")
-            Find(Of ComboBox)(form, "cbxSelectBoard").SelectedIndex = 0
+            Find(Of ComboBox)(form, "cbxSelectBoard").SelectedIndex = 1
             active.PerformClick()
             Assert.True(Find(Of PictureBox)(form, "pbOut1").Enabled)
             Assert.True(Find(Of PictureBox)(form, "pbIn32").Enabled)
@@ -45,8 +53,10 @@ Public Class DigitalIOTests
             Assert.False(IsRed(Find(Of PictureBox)(form, "pbOut2")))
             Assert.Equal("9", Find(Of TextBox)(form, "tbxOutput").Text)
             Dim dwInPort As UInteger
-            d64h_di_readport(0, dwInPort)
+            d64h_di_readport(1, dwInPort)
             Assert.Equal(9UI, dwInPort)
+            d64h_di_readport(0, dwInPort)
+            Assert.NotEqual(9UI, dwInPort)
 
             Dim input As TextBox = Find(Of TextBox)(form, "tbxInput")
             Assert.True(PumpUntil(Function() input.Text <> ""), "the timer did not read the inputs")
@@ -61,7 +71,7 @@ Public Class DigitalIOTests
             Assert.Equal("1", Find(Of TextBox)(form, "tbxOutput").Text)
 
             active.PerformClick()
-            Assert.True(CardIsClosed(0))
+            Assert.True(CardIsClosed(1))
             Assert.False(Find(Of PictureBox)(form, "pbOut1").Enabled)
             Assert.False(Find(Of PictureBox)(form, "pbIn1").Enabled)
         End Using
