@@ -2,6 +2,8 @@
  * Stand-in for the card's driver DLL (D64HDLL.dll), not the real driver.
  * It simulates two cards (card ID = scanned index) whose inputs are wired to their own
  * outputs through a loopback cable, and exports only the functions the two programs call.
+ * A test may set D64H_CARDS to fewer cards (0 or 1); it is read on each call, so setting it
+ * while a program runs takes the cards from that ID on away.
  * Build: gcc -shared -fPIC -o stubs/libD64HDLL.so stubs/D64HDLL.c
  */
 #include <stdlib.h>
@@ -39,7 +41,14 @@ static double now(void)
     return ts.tv_sec + ts.tv_nsec / 1e9;
 }
 
-#define CARD(id) struct card *c; if ((id) >= CARDS) return ERROR_INVALID_CARD_ID; c = &cards[id]
+/* The cards present: CARDS, or fewer where a test sets D64H_CARDS. */
+static int cards_present(void)
+{
+    const char *n = getenv("D64H_CARDS");
+    return n && atoi(n) < CARDS ? atoi(n) : CARDS;
+}
+
+#define CARD(id) struct card *c; if ((id) >= cards_present()) return ERROR_INVALID_CARD_ID; c = &cards[id]
 
 /* The output value after `step` pattern steps; once the pattern ends its last value stays. */
 static unsigned int output_at(struct card *c, double step)
@@ -60,13 +69,13 @@ static double do_step(struct card *c)
 
 short d64h_scan(short *pCardNum, byte *pAvailCards)
 {
-    *pCardNum = CARDS;
+    *pCardNum = cards_present();
     return SUCCESS_NO_ERROR;
 }
 
 short d64h_cardinfo_get(unsigned short ScannedIndex, byte *pCardID)
 {
-    if (ScannedIndex >= CARDS)
+    if (ScannedIndex >= cards_present())
         return ERROR_INVALID_SCANNED_INDEX;
     *pCardID = (byte)ScannedIndex;
     return SUCCESS_NO_ERROR;
@@ -163,7 +172,7 @@ short d64h_do_async_dblbuf_mode(byte bCardID, unsigned short wDblBufEnable)
 
 short d64h_di_available_memory(byte bCardID, unsigned int *pMemSize)
 {
-    if (bCardID >= CARDS)
+    if (bCardID >= cards_present())
         return ERROR_INVALID_CARD_ID;
     *pMemSize = DI_FREE_UNITS;
     return SUCCESS_NO_ERROR;

@@ -42,16 +42,15 @@ Friend Module Ui
         Return done()
     End Function
 
-    ' Runs action and returns the text of the message box it opened, after closing that box.
+    ' Runs action and returns the texts of the message boxes it opened, one a line, closing each.
     Function MessageFrom(ByVal action As Action) As String
-        Dim text As String = Nothing
+        Dim texts As New List(Of String)
         Dim closer As New Timer With {.Interval = 50}
         AddHandler closer.Tick,
             Sub()
                 For Each box As Form In Application.OpenForms
-                    If box.GetType.Name = "MessageBoxForm" Then
-                        text = CStr(box.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
-                        closer.Stop()
+                    If box.GetType.Name = "MessageBoxForm" AndAlso box.Visible Then
+                        texts.Add(CStr(box.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
                         box.Close()
                         Exit For
                     End If
@@ -60,7 +59,7 @@ Friend Module Ui
         closer.Start()
         action()
         closer.Dispose()
-        Return text
+        Return String.Join(vbLf, texts)
     End Function
 
     ' A card that the program closed can be opened again; one it left open cannot.
