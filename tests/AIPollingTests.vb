@@ -16,10 +16,22 @@ Public Class AIPollingTests
     Public Sub StartListsTheScannedCardsAndSetsTheYLimits()
         Using form As Form1 = Start(Of Form1)()
             Dim boards As ComboBox = Find(Of ComboBox)(form, "cbxSelBoard")
-            Assert.Equal({" 0: &H 0", " 1: &H 1"}, boards.Items.Cast(Of String))
+            Assert.Equal({" 0: &H0", " 1: &H1"}, boards.Items.Cast(Of String))
             Assert.Equal("&HFFFFFFFF", Find(Of TextBox)(form, "tbxYup").Text)
             Assert.Equal("&H0", Find(Of TextBox)(form, "tbxYdown").Text)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub StartWithNoCardsListsNoBoards()
+        Environment.SetEnvironmentVariable("D64H_CARDS", "0")
+        Try
+            Using form As Form1 = Start(Of Form1)()
+                Assert.Empty(Find(Of ComboBox)(form, "cbxSelBoard").Items)
+            End Using
+        Finally
+            Environment.SetEnvironmentVariable("D64H_CARDS", Nothing)
+        End Try
     End Sub
 
     <Fact>
@@ -30,6 +42,7 @@ Public Class AIPollingTests
             Assert.Equal("&STOP", active.Text)
             Assert.False(Find(Of Button)(form, "btnExit").Enabled)
             Assert.False(CardIsClosed(1), "ACTIVE did not open the selected card 1")
+            Assert.False(Find(Of ComboBox)(form, "cbxSelBoard").Enabled, "another board can be picked while running")
 
             Assert.True(PumpUntil(Function() DiBuf(form)(256) <> 0), "no half was plotted")
             Assert.Equal(&HFFFFFFFFUI, DiBuf(form)(256))
@@ -39,6 +52,7 @@ Public Class AIPollingTests
             active.PerformClick()
             Assert.Equal("&ACTIVE", active.Text)
             Assert.True(Find(Of Button)(form, "btnExit").Enabled)
+            Assert.True(Find(Of ComboBox)(form, "cbxSelBoard").Enabled)
             Assert.True(CardIsClosed(1))
         End Using
     End Sub
@@ -68,7 +82,6 @@ Public Class AIPollingTests
         Using form As Form1 = Start(Of Form1)()
             Find(Of TextBox)(form, "tbxDataNum").Text = "40962"
             Assert.Equal("Too much samples to be acquired", MessageFrom(Sub() Activate(form)))
-            Find(Of Button)(form, "btnActive").PerformClick()
         End Using
     End Sub
 

@@ -22,7 +22,7 @@ Public Class Form1
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim bCardTypeList As Byte
-        Dim i As UInt16
+        Dim i As Integer
 
         wRtn = d64h_scan(wTotalBoards, 0)
         If wRtn <> 0 Then
@@ -35,7 +35,7 @@ Public Class Form1
             If wRtn <> 0 Then
                 MsgBox("Get Card Information Err")
             End If
-            cbxSelBoard.Items.Add(Str(i) & ": " & "&H" & Str(bCardTypeList))
+            cbxSelBoard.Items.Add(Str(i) & ": " & "&H" & Hex(bCardTypeList))
         Next i
 
         tbxYup.Text = "&HFFFFFFFF"
@@ -59,6 +59,10 @@ Public Class Form1
 
     End Sub
 
+    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        If btnActive.Text = "&STOP" Then btnActive_Click(sender, e)
+    End Sub
+
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
         Me.Close()
     End Sub
@@ -76,11 +80,16 @@ Public Class Form1
 
             btnActive.Text = "&STOP"
             btnExit.Enabled = False
+            cbxSelBoard.Enabled = False
 
             '// Open Card
             wRtn = d64h_open(bSelCardID)
             If wRtn <> 0 Then
                 MsgBox("Open Card Err." & "Error Code:" & Str(wRtn))
+                btnActive.Text = "&ACTIVE"
+                btnExit.Enabled = True
+                cbxSelBoard.Enabled = True
+                Exit Sub
             End If
 
             '// Check DI available memory
@@ -94,6 +103,7 @@ Public Class Form1
             ' free.
             If (dwDataNum * 4) > (ul_freeCount * 1024) Then
                 MsgBox("Too much samples to be acquired")
+                btnActive_Click(sender, e)
                 Exit Sub
             End If
 
@@ -106,18 +116,21 @@ Public Class Form1
             wRtn = d64h_di_config(bSelCardID, 1, 0, 4, 0)
             If wRtn <> 0 Then
                 MsgBox("DI Config Error.Error Code =" & Str(wRtn))
+                btnActive_Click(sender, e)
                 Exit Sub
             End If
 
             wRtn = d64h_di_async_dblbuf_mode(bSelCardID, 1)
             If wRtn <> 0 Then
                 MsgBox("Disable DO double-buffer mode Error.Error Code =" & Str(wRtn))
+                btnActive_Click(sender, e)
                 Exit Sub
             End If
 
             wRtn = d64h_do_async_dblbuf_mode(bSelCardID, 1)
             If wRtn <> 0 Then
                 MsgBox("Disable DO double-buffer mode Error.Error Code =" & Str(wRtn))
+                btnActive_Click(sender, e)
                 Exit Sub
             End If
 
@@ -125,6 +138,7 @@ Public Class Form1
 
             If wRtn <> 0 Then
                 MsgBox("d64h_conti_pattern_write Error.Error Code =" & Str(wRtn))
+                btnActive_Click(sender, e)
                 Exit Sub
             End If
 
@@ -134,6 +148,7 @@ Public Class Form1
 
             If wRtn <> 0 Then
                 MsgBox("Conti Read Port Error.Error Code =" & Str(wRtn))
+                btnActive_Click(sender, e)
                 Exit Sub
             End If
 
@@ -142,6 +157,7 @@ Public Class Form1
 
             btnActive.Text = "&ACTIVE"
             btnExit.Enabled = True
+            cbxSelBoard.Enabled = True
             Me.Timer1.Enabled = False 'stop polling
 
             wRtn = d64h_di_async_clear(bSelCardID, bMemFull)
@@ -201,6 +217,7 @@ Public Class Form1
         pbxDisplay.Refresh()
         g.DrawLines(redpen, tempbuf)
         redpen.Dispose()
+        blackpen.Dispose()
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
@@ -216,17 +233,22 @@ Public Class Form1
         '****Double buffer DI Start ********************
         wRtn = d64h_di_async_dblbuf_halfready(bSelCardID, pHalfReady, 0)
         If wRtn <> 0 Then
+            Me.Timer1.Enabled = False
             MsgBox("async_dblbuf_halfready Error|!" & "Error Code:" & Str(wRtn))
             ' The caption reads "&STOP" here, so this runs the stop branch. That turns off the
             ' timer, clears both transfers and closes the card.
             btnActive_Click(sender, e)
+            g.Dispose()
         Else
             If pHalfReady Then
                 ' Each transfer writes the finished half into DiBuf from index 0, replacing the
                 ' previous half.
                 wRtn = d64h_di_async_dblbuf_transfer(bSelCardID, DiBuf(0))
                 If wRtn <> 0 Then
+                    Me.Timer1.Enabled = False
                     MsgBox("async_dblbuf_transfer|!" & "Error Code:" & Str(wRtn))
+                    btnActive_Click(sender, e)
+                    g.Dispose()
                     Exit Sub
                 End If
 
