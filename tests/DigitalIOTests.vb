@@ -15,7 +15,7 @@ Public Class DigitalIOTests
     <Fact>
     Public Sub StartListsTheScannedCards()
         Using form As Form1 = Start(Of Form1)()
-            Assert.Equal({" 0: &H 0", " 1: &H 1"}, Find(Of ComboBox)(form, "cbxSelectBoard").Items.Cast(Of String))
+            Assert.Equal({" 0: &H0", " 1: &H1"}, Find(Of ComboBox)(form, "cbxSelectBoard").Items.Cast(Of String))
         End Using
     End Sub
 
@@ -45,6 +45,7 @@ Public Class DigitalIOTests
             active.PerformClick()
             Assert.True(Find(Of PictureBox)(form, "pbOut1").Enabled)
             Assert.True(Find(Of PictureBox)(form, "pbIn32").Enabled)
+            Assert.False(Find(Of ComboBox)(form, "cbxSelectBoard").Enabled, "another board can be picked while active")
 
             Click(Find(Of PictureBox)(form, "pbOut1"))
             Click(Find(Of PictureBox)(form, "pbOut4"))
@@ -74,6 +75,36 @@ Public Class DigitalIOTests
             Assert.True(CardIsClosed(1))
             Assert.False(Find(Of PictureBox)(form, "pbOut1").Enabled)
             Assert.False(Find(Of PictureBox)(form, "pbIn1").Enabled)
+            Assert.True(Find(Of ComboBox)(form, "cbxSelectBoard").Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ACardThatFailsToOpenIsNotStarted()
+        Using form As Form1 = Start(Of Form1)()
+            Dim active As Button = Find(Of Button)(form, "btnActive")
+            Find(Of ComboBox)(form, "cbxSelectBoard").SelectedIndex = 1
+            d64h_open(1)
+            Assert.Equal("Open Card Err.Error Code:-102", MessageFrom(Sub() active.PerformClick()))
+            Assert.Equal("&Active", active.Text)
+            Assert.False(Find(Of PictureBox)(form, "pbOut1").Enabled)
+            Assert.False(CType(Field(form, "_Timer1"), Timer).Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AFailedReadStopsAfterOneMessage()
+        Using form As Form1 = Start(Of Form1)()
+            Dim active As Button = Find(Of Button)(form, "btnActive")
+            Find(Of ComboBox)(form, "cbxSelectBoard").SelectedIndex = 1
+            active.PerformClick()
+            Environment.SetEnvironmentVariable("D64H_CARDS", "1")
+            Try
+                Assert.Equal("Read DI port Error!!!" & vbLf & "Close Card Err.Error Code:-201",
+                             MessageFrom(Sub() PumpUntil(Function() active.Text = "&Active")))
+            Finally
+                Environment.SetEnvironmentVariable("D64H_CARDS", Nothing)
+            End Try
         End Using
     End Sub
 

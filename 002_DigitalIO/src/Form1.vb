@@ -32,7 +32,7 @@ Public Class Form1
 
                 ' Entries are added in board order, so the list index is the board number used on
                 ' selection.
-                cbxSelectBoard.Items.Add(Str(wBoardNo) & ": &H" & Str(bCardID))
+                cbxSelectBoard.Items.Add(Str(wBoardNo) & ": &H" & Hex(bCardID))
             Next wBoardNo
         End If
 
@@ -88,6 +88,10 @@ Public Class Form1
 
         wRtn = D64H.d64h_do_writeport(bSelCardID, dwOutPort)
 
+        If wRtn <> 0 Then
+            MsgBox("Write DO port Error!!!")
+        End If
+
     End Sub
 
     Private Sub cbxSelectBoard_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbxSelectBoard.SelectedIndexChanged
@@ -99,6 +103,10 @@ Public Class Form1
             MsgBox("Get Card Information Err")
         End If
 
+    End Sub
+
+    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        If btnActive.Text = "&Stop" Then Button1_Click(sender, e)
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
@@ -118,6 +126,7 @@ Public Class Form1
 
             Timer1.Enabled = False
             btnExit.Enabled = True
+            cbxSelectBoard.Enabled = True
             btnActive.Text = "&Active"
 
             wRtn = D64H.d64h_close(bSelCardID)
@@ -138,6 +147,8 @@ Public Class Form1
 
             If wRtn <> 0 Then
                 MsgBox("Open Card Err.Error Code:" & Str(wRtn))
+                btnActive.Text = "&Active"
+                Exit Sub
             End If
 
             For wIdx = 1 To 32
@@ -147,6 +158,7 @@ Public Class Form1
 
             Timer1.Enabled = True
             btnExit.Enabled = False
+            cbxSelectBoard.Enabled = False
 
         End If
 
@@ -162,7 +174,10 @@ Public Class Form1
         wRtn = D64H.d64h_di_readport(bSelCardID, dwInPort)
 
         If wRtn <> 0 Then
+            Timer1.Enabled = False
             MsgBox("Read DI port Error!!!")
+            Button1_Click(sender, e)
+            Exit Sub
         End If
 
         tbxInput.Text = Hex(dwInPort)
