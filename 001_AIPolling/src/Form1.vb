@@ -107,34 +107,34 @@ Public Class Form1
                 Exit Sub
             End If
 
-            wRtn = d64h_do_config(bSelCardID, 1, 0, 32)
+            wRtn = d64h_do_config(bSelCardID, TRIG_SOURCE_INT_PACER, OREQ_DISABLE, OTRIG_HIGH)
             If wRtn <> 0 Then
                 MsgBox("DO Config Error.Error Code =" & Str(wRtn))
             End If
 
 
-            wRtn = d64h_di_config(bSelCardID, 1, 0, 4, 0)
+            wRtn = d64h_di_config(bSelCardID, TRIG_SOURCE_INT_PACER, 0, DI_TRIG_RISING, IREQ_FALLING)
             If wRtn <> 0 Then
                 MsgBox("DI Config Error.Error Code =" & Str(wRtn))
                 btnActive_Click(sender, e)
                 Exit Sub
             End If
 
-            wRtn = d64h_di_async_dblbuf_mode(bSelCardID, 1)
+            wRtn = d64h_di_async_dblbuf_mode(bSelCardID, DOUBLE_BUFFER_MODE_ENABLE)
             If wRtn <> 0 Then
                 MsgBox("Disable DO double-buffer mode Error.Error Code =" & Str(wRtn))
                 btnActive_Click(sender, e)
                 Exit Sub
             End If
 
-            wRtn = d64h_do_async_dblbuf_mode(bSelCardID, 1)
+            wRtn = d64h_do_async_dblbuf_mode(bSelCardID, DOUBLE_BUFFER_MODE_ENABLE)
             If wRtn <> 0 Then
                 MsgBox("Disable DO double-buffer mode Error.Error Code =" & Str(wRtn))
                 btnActive_Click(sender, e)
                 Exit Sub
             End If
 
-            wRtn = d64h_conti_writeport(bSelCardID, DoBuf(0), 10240, 65535, 100000, 2)
+            wRtn = d64h_conti_writeport(bSelCardID, DoBuf(0), 10240, 65535, 100000, ASYNCH_OP)
 
             If wRtn <> 0 Then
                 MsgBox("d64h_conti_pattern_write Error.Error Code =" & Str(wRtn))
@@ -143,7 +143,7 @@ Public Class Form1
             End If
 
             ' The box is in kHz, so 100 becomes 100000 samples per second.
-            wRtn = d64h_conti_readport(bSelCardID, DiBuf(0), dwDataNum, CType(tbxSRate.Text, Single) * 1000, 2)
+            wRtn = d64h_conti_readport(bSelCardID, DiBuf(0), dwDataNum, CType(tbxSRate.Text, Single) * 1000, ASYNCH_OP)
 
 
             If wRtn <> 0 Then
