@@ -21,7 +21,7 @@ Public Class Form1
     Private DiBuf(40960) As UInt32                                             '// for DI
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim bCardTypeList As Byte
+        Dim bCardID As Byte
         Dim i As Integer
 
         wRtn = d64h_scan(wTotalBoards, 0)
@@ -31,11 +31,11 @@ Public Class Form1
         End If
 
         For i = 0 To wTotalBoards - 1
-            wRtn = d64h_cardinfo_get(i, bCardTypeList)
+            wRtn = d64h_cardinfo_get(i, bCardID)
             If wRtn <> 0 Then
                 MsgBox("Get Card Information Err")
             End If
-            cbxSelBoard.Items.Add(Str(i) & ": " & "&H" & Hex(bCardTypeList))
+            cbxSelBoard.Items.Add(Str(i) & ": " & "&H" & Hex(bCardID))
         Next i
 
         tbxYup.Text = "&HFFFFFFFF"
@@ -68,7 +68,7 @@ Public Class Form1
     End Sub
 
     Private Sub btnActive_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnActive.Click
-        Dim bMemFull As Long
+        Dim ul_accessCount As Long
         Dim ul_freeCount As Long
 
         wBoardNo = cbxSelBoard.SelectedIndex
@@ -160,12 +160,12 @@ Public Class Form1
             cbxSelBoard.Enabled = True
             Me.Timer1.Enabled = False 'stop polling
 
-            wRtn = d64h_di_async_clear(bSelCardID, bMemFull)
+            wRtn = d64h_di_async_clear(bSelCardID, ul_accessCount)
             If wRtn <> 0 Then
                 MsgBox("DI Clear.Error Code =" & Str(wRtn))
             End If
 
-            wRtn = d64h_do_async_clear(bSelCardID, bMemFull)
+            wRtn = d64h_do_async_clear(bSelCardID, ul_accessCount)
             If wRtn <> 0 Then
                 MsgBox("DO Clear Error.Error Code =" & Str(wRtn))
             End If
