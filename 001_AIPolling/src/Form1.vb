@@ -188,9 +188,7 @@ Public Class Form1
     '//-----------------------------------------------------------------------
     Private Sub PlotData(ByVal g As Graphics)
         Dim redpen As New Pen(Color.Red)
-        Dim blackpen As New Pen(Color.Black)
         Dim draw_data(dwDataNum - 1) As PointF
-        Dim rawdata(1) As PointF
         Dim j As UInt16
         Dim tempbuf() As PointF
         Dim x_step As Single
@@ -217,7 +215,6 @@ Public Class Form1
         pbxDisplay.Refresh()
         g.DrawLines(redpen, tempbuf)
         redpen.Dispose()
-        blackpen.Dispose()
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
