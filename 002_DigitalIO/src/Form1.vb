@@ -106,14 +106,14 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If btnActive.Text = "&Stop" Then Button1_Click(sender, e)
+        If btnActive.Text = "&Stop" Then btnActive_Click(sender, e)
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
         Me.Close()
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnActive.Click
+    Private Sub btnActive_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnActive.Click
         Dim wIdx As UShort
 
         If cbxSelectBoard.SelectedIndex = -1 Then
@@ -176,7 +176,7 @@ Public Class Form1
         If wRtn <> 0 Then
             Timer1.Enabled = False
             MsgBox("Read DI port Error!!!")
-            Button1_Click(sender, e)
+            btnActive_Click(sender, e)
             Exit Sub
         End If
 
