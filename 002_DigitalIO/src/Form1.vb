@@ -96,7 +96,7 @@ Public Class Form1
 
     Private Sub cbxSelectBoard_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbxSelectBoard.SelectedIndexChanged
 
-        wBoardNo = CType(cbxSelectBoard.SelectedIndex, UInt16)
+        wBoardNo = cbxSelectBoard.SelectedIndex
         wRtn = D64H.d64h_cardinfo_get(wBoardNo, bSelCardID)
 
         If wRtn <> 0 Then
